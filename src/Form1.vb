@@ -1,29 +1,29 @@
 Public Class Form1
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' An empty selection matches no case, leaving OkOnly: a plain OK box.
-        Dim s As Integer = MsgBoxStyle.OkOnly
+        Dim style As Integer = MsgBoxStyle.OkOnly
         Select Case buttonstyle.SelectedItem
             Case "OK"
-                s = s + MsgBoxStyle.OkOnly
+                style = style + MsgBoxStyle.OkOnly
             Case "OK Cancel"
-                s = s + MsgBoxStyle.OkCancel
+                style = style + MsgBoxStyle.OkCancel
             Case "Cancel Retry"
-                s = s + MsgBoxStyle.RetryCancel
+                style = style + MsgBoxStyle.RetryCancel
             Case "Yes No"
-                s = s + MsgBoxStyle.YesNo
+                style = style + MsgBoxStyle.YesNo
         End Select
         ' Icon flags add onto the button value without overlap: "Yes No" plus "Warning" gives
         ' YesNo + Exclamation.
         Select Case icon.SelectedItem
             Case "Default Program Icon"
-                s = s + MsgBoxStyle.SystemModal
+                style = style + MsgBoxStyle.SystemModal
             Case "Error"
-                s = s + MsgBoxStyle.Critical
+                style = style + MsgBoxStyle.Critical
             Case "Warning"
-                s = s + MsgBoxStyle.Exclamation
+                style = style + MsgBoxStyle.Exclamation
             Case "Information"
-                s = s + MsgBoxStyle.Information
+                style = style + MsgBoxStyle.Information
         End Select
-        MsgBox(messagebox.Text, s, titlebox.Text)
+        MsgBox(messagebox.Text, style, titlebox.Text)
     End Sub
 End Class
